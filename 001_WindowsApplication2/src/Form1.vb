@@ -27,9 +27,10 @@ Public Class Form1
 
     Private Sub lstlista_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstlista.SelectedIndexChanged
         ' Filling txtNombre with the selected entry means pressing Añadir or Enter adds a copy of
-        ' it.
-        txtNombre.Text = lstlista.GetItemText(lstlista.SelectedItem)
-        txtselecion.Text = lstlista.GetItemText(lstlista.SelectedItem)
+        ' it. Text is the selected entry's text, or "" once it is removed (under Mono,
+        ' GetItemText(Nothing) throws).
+        txtNombre.Text = lstlista.Text
+        txtselecion.Text = lstlista.Text
     End Sub
 
     Private Sub txtNombre_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNombre.TextChanged
