@@ -8,9 +8,9 @@ Public Class Form1Tests
         Return form.Controls(name)
     End Function
 
-    Private Shared Function Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args As Object()) As Object
-        Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
-    End Function
+    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
+    End Sub
 
     Private Sub Click(ByVal name As String)
         Raise(Find(name), "OnClick", EventArgs.Empty)

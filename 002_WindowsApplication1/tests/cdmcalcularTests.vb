@@ -8,6 +8,10 @@ Public Class cdmcalcularTests
         Return CType(form.Controls(name), TextBox)
     End Function
 
+    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
+    End Sub
+
     Private Sub Choose(ByVal name As String)
         CType(form.Controls(name), RadioButton).Checked = True
     End Sub
@@ -16,15 +20,14 @@ Public Class cdmcalcularTests
         Field("txtx").Text = x
         Field("txty").Text = y
         Field("txtz").Text = z
-        Dim button = form.Controls("btncalcular")
-        button.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(button, New Object() {EventArgs.Empty})
+        Raise(form.Controls("btncalcular"), "OnClick", EventArgs.Empty)
     End Sub
 
     <Fact>
     Public Sub StartOpensTheCalculator()
         Dim app = GetType(WindowsApplication1.cdmcalcular).Assembly.GetType("WindowsApplication1.My.MyApplication")
         Dim instance = Activator.CreateInstance(app)
-        app.GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(instance, Nothing)
+        Raise(instance, "OnCreateMainForm")
         Dim main = CType(app.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(instance), Form)
         Assert.IsType(Of WindowsApplication1.cdmcalcular)(main)
         Assert.Equal("teorema de pitagora", main.Text)
