@@ -57,8 +57,16 @@ Public Class cdmcalcular
 
         If optx.Checked = True Then
             ' Example: z = 5, y = 4 gives (25 - 16) ^ 0.5 = 3.
+            If Val(txty.Text) ^ 2 > Val(txtz.Text) ^ 2 Then
+                MsgBox("El cateto no puede ser mayor que la hipotenusa")
+                Exit Sub
+            End If
             txtx.Text = ((Val(txtz.Text) ^ 2) - (Val(txty.Text) ^ 2)) ^ 0.5
         ElseIf opty.Checked = True Then
+            If Val(txtx.Text) ^ 2 > Val(txtz.Text) ^ 2 Then
+                MsgBox("El cateto no puede ser mayor que la hipotenusa")
+                Exit Sub
+            End If
             txty.Text = ((Val(txtz.Text) ^ 2) - (Val(txtx.Text) ^ 2)) ^ 0.5
 
         ElseIf optz.Checked = True Then
