@@ -1,7 +1,7 @@
 Public Class cdmcalcular
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdmsalir.Click
+    Private Sub cdmsalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cdmsalir.Click
         End
 
     End Sub
@@ -15,7 +15,7 @@ Public Class cdmcalcular
     ''' <summary>
     ''' Clears all sides and locks y, the unknown, so only the calculation writes it.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opty.CheckedChanged
+    Private Sub opty_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opty.CheckedChanged
         txtx.Text = " "
         txty.Text = " "
         txtz.Text = " "
